@@ -59,7 +59,7 @@ Public Class NumerologyTests
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TalveLin.exe")
         Using program = Process.Start("mono", """" & exe & """")
             Try
-                Process.Start(New ProcessStartInfo("xdotool", "search --sync --name ^Exit$ mousemove --window %1 10 10 click 1") With {.UseShellExecute = False}).WaitForExit(10000)
+                Process.Start("xdotool", "search --sync --name ^Exit$ mousemove --window %1 10 10 click 1").WaitForExit(10000)
                 Assert.True(program.WaitForExit(5000))
                 Assert.Equal(0, program.ExitCode)
             Finally
